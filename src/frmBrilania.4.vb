@@ -1,0 +1,4 @@
+Partial Public Class frmBrilania
+    Inherits System.Windows.Forms.Form
+
+End Class
