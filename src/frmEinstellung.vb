@@ -22,6 +22,7 @@ Public Class frmEinstellung
         frmBrilania.Streckenneigung = nud_Streckenneigung.Value
         frmBrilania.Daten_ins_TPN = cbDaten_ins_TPN.Checked
         frmBrilania.gbSchnellstart.Visible = cbSchnellstart.Checked
+        frmBrilania.bnTPN_übernahme.Visible = cbDaten_ins_TPN.Checked
         ' An empty train is not recalculated.
         If frmBrilania.Der_Zug.Count > 0 Then
             frmBrilania.Zugdaten_berechnen()

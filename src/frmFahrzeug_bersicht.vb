@@ -15,5 +15,6 @@ Public Class frmFahrzeugÜbersicht
     End Sub
 
     Private Sub cmd_nach_Art_Click(sender As Object, e As EventArgs) Handles cmd_nach_Art.Click
+        dbFahrzeugTabelle.DataSource = (From fz In frmBrilania.Fahrzeugliste Order By fz.Art Select fz).ToList
     End Sub
 End Class
