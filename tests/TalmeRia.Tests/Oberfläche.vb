@@ -48,14 +48,15 @@ Friend Module Oberfläche
     ''' Runs an action that opens a modal message box, closes that box when it shows, and returns
     ''' the texts it displayed ("" when none opened).
     ''' </summary>
-    Friend Function Meldung_bei(ByVal Aktion As Action) As String
+    Friend Function Meldung_bei(ByVal Aktion As Action, Optional ByVal Knopf As String = "") As String
         Dim Gelesen As String = ""
         Dim Uhr As New Windows.Forms.Timer With {.Interval = 200}
         AddHandler Uhr.Tick, Sub()
                                  For Each Formular As Form In Application.OpenForms.Cast(Of Form).ToList
                                      If Formular.Modal Then
                                          Gelesen = String.Join(" ", Formular.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & Formular.Text
-                                         Formular.Close()
+                                         Dim Gewählt = Formular.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = Knopf)
+                                         If Gewählt IsNot Nothing Then Gewählt.PerformClick() Else Formular.Close()
                                      End If
                                  Next
                              End Sub
@@ -63,5 +64,42 @@ Friend Module Oberfläche
         Aktion()
         Uhr.Stop()
         Return Gelesen
+    End Function
+End Module
+
+''' <summary>
+''' Vehicles and helpers that several tests share.
+''' </summary>
+Friend Module Testdaten
+
+    Friend Function Neues_Fahrzeug(ByVal Name As String, ByVal Art As String, Optional ByVal Masse As Decimal = 20,
+                                   Optional ByVal BrVoll As Decimal = 0, Optional ByVal BrLeer As Decimal = 0) As Fahrzeug
+        Return New Fahrzeug With {.Name = Name, .Art = Art, .Masse = Masse, .BrVoll = BrVoll, .BrLeer = BrLeer,
+                                  .LadungsArt = New List(Of String), .Streckenklasse = "A1", .Kupplung = "DB", .Vmax = 100}
+    End Function
+
+    ''' <summary>
+    ''' A database of one Tfz, one Wagen and one Baumaschiene, in the main window's combo boxes.
+    ''' </summary>
+    Friend Sub Datenbank_einrichten(ByVal Fenster As frmBrilania)
+        Dim Lok = Neues_Fahrzeug("V100", "Tfz", 80, 60)
+        With Lok : .LüP = 14 : .Achsen = 4 : .Ps = 1000 : .Vmax = 100 : .Streckenklasse = "C2" : End With
+        Dim Wagen = Neues_Fahrzeug("Res", "Wagen", 25, 40, 20)
+        With Wagen : .LüP = 20 : .Achsen = 4 : .MaxMasse = 50 : .Vmax = 120 : .Streckenklasse = "D4" : .LadungsArt.Add("Schienen") : End With
+        Dim Maschine = Neues_Fahrzeug("Stopfer", "Baumaschiene", 60, 0)
+        With Maschine : .LüP = 30 : .Achsen = 4 : .BrilaNia = 50 : .Vmax = 80 : .Streckenklasse = "B1" : .BZA = True : End With
+        Fenster.Fahrzeugliste = New List(Of Fahrzeug) From {Lok, Wagen, Maschine}
+        Formulare.frmFahrzeug_Stamdaten.Cboboxenfuellen()
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's Click as a mouse click on it does.
+    ''' </summary>
+    Friend Sub Klicken(ByVal Steuerelement As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Steuerelement, {EventArgs.Empty})
+    End Sub
+
+    Friend Function Temporäre_Datei(ByVal Endung As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & Endung)
     End Function
 End Module
