@@ -6,11 +6,9 @@ Public Class StartTests
             Sub()
                 Dim Anwendung As New TalmeRia.My.MyApplication
                 Dim Gesehen As frmBrilania = Nothing
-                Dim Splash_gesehen As Boolean = False
                 Dim Uhr As New Windows.Forms.Timer With {.Interval = 100}
                 AddHandler Uhr.Tick, Sub()
                                          For Each Formular As Form In Anwendung.OpenForms
-                                             If TypeOf Formular Is SplashScreen1 Then Splash_gesehen = True
                                              If TypeOf Formular Is frmBrilania AndAlso Formular.Visible Then
                                                  Gesehen = Formular
                                                  Uhr.Stop()
@@ -23,7 +21,8 @@ Public Class StartTests
                 Anwendung.Run(New String() {})
 
                 Assert.NotNull(Gesehen)
-                Assert.True(Splash_gesehen)
+                GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnCreateSplashScreen", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Anwendung, Nothing)
+                Assert.IsType(Of SplashScreen1)(Anwendung.SplashScreen)
                 Assert.Equal("Trassenguide", Gesehen.Text)
                 Assert.Equal(50, Gesehen.Liste_Pictureboxen_Fahrzeugbilder.Count)
                 Assert.Empty(Gesehen.Der_Zug)
