@@ -98,6 +98,11 @@ Partial Public Class frmBrilania
             AddHandler Liste_Label_Bremse_voll(i - 1).Click, AddressOf Bremse_Click
             AddHandler Liste_Label_Bremse_leer(i - 1).Click, AddressOf Bremse_Click
         Next
+        For Each Menü In Liste_Textboxen_Beladungsgewicht.Select(Function(Feld) Feld.ContextMenuStrip).Distinct
+            For Each Eintrag As ToolStripItem In Menü.Items
+                If {"Voll", "Halbvoll", "Leer"}.Contains(Eintrag.Text) Then AddHandler Eintrag.Click, AddressOf Ladung_Kontextmenü_Click
+            Next
+        Next
         Liste_Schnellstartbutton.AddRange({bn1Schnellstart, bn2Schnellstart, bn3Schnellstart, bn4Schnellstart, bn5Schnellstart, bn6Schnellstart})
     End Sub
 
