@@ -55,9 +55,7 @@ Public Module Updaten
         If Not IO.File.Exists(exepunkt) Then Exit Sub
         Dim versions As FileVersionInfo = FileVersionInfo.GetVersionInfo(IO.Path.Combine(Updatepfad, "Trassenguide.exe"))
         Dim result As Boolean
-        If versions.FileMajorPart > My.Application.Info.Version.Major Then result = True
-        If versions.FileMinorPart > My.Application.Info.Version.Minor Then result = True
-        If versions.FileBuildPart > My.Application.Info.Version.Build Then result = True
+        result = New Version(versions.FileMajorPart, versions.FileMinorPart, versions.FileBuildPart) > New Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
 
         If result = True Then
             If MessageBox.Show("Update verfügbar! " & vbCrLf & "Wollen sie ein Update auf die Neuste Version durchführen?" & vbCrLf & "momentane Version : " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build & vbCrLf & "neuste Version           : " & versions.FileMajorPart & "." & versions.FileMinorPart & "." & versions.FileBuildPart, "Neue Version verfügbar", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then UpdateAusführen()
