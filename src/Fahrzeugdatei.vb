@@ -40,6 +40,12 @@ Public Module Fahrzeugdatei
                 .Bilddaten_vorhanden = Eintrag.<Bild>.Value <> ""
                 If .Bilddaten_vorhanden Then
                     .Bild = New Bitmap(New IO.MemoryStream(Convert.FromBase64String(Eintrag.<Bild>.Value)))
+                ElseIf .Art = "Tfz" Then
+                    .Bild = My.Resources.TFZdummy
+                ElseIf .Art = "Wagen" Then
+                    .Bild = My.Resources.Wagendummy
+                Else
+                    .Bild = My.Resources.CSMdummy
                 End If
             End With
             Liste.Add(fz)

@@ -12,6 +12,7 @@ Public Class FahrzeugdatenbankTests
                     .BrilaNia = 75 : .Ps = 1100 : .Kupplung = "andere" : .Bild = Bild : .BZA = True
                 End With
                 Dim Wagen = Neues_Fahrzeug("Res", "Wagen", 25, 40, 20)
+                Wagen.Bild = Nothing
                 Wagen.LadungsArt.AddRange({"Schienen", "Schwellen"})
                 Dim Maschine = Neues_Fahrzeug("Stopfer", "Baumaschiene")
 
@@ -29,6 +30,7 @@ Public Class FahrzeugdatenbankTests
                 End With
                 Assert.Equal({"Schienen", "Schwellen"}, Gelesen(1).LadungsArt)
                 Assert.False(Gelesen(1).Bilddaten_vorhanden)
+                Assert.NotNull(Gelesen(1).Bild)
                 Assert.Equal("Baumaschiene", Gelesen(2).Art)
             End Sub)
     End Sub

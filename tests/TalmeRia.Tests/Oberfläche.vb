@@ -75,7 +75,7 @@ Friend Module Testdaten
     Friend Function Neues_Fahrzeug(ByVal Name As String, ByVal Art As String, Optional ByVal Masse As Decimal = 20,
                                    Optional ByVal BrVoll As Decimal = 0, Optional ByVal BrLeer As Decimal = 0) As Fahrzeug
         Return New Fahrzeug With {.Name = Name, .Art = Art, .Masse = Masse, .BrVoll = BrVoll, .BrLeer = BrLeer,
-                                  .LadungsArt = New List(Of String), .Streckenklasse = "A1", .Kupplung = "DB", .Vmax = 100}
+                                  .LadungsArt = New List(Of String), .Streckenklasse = "A1", .Kupplung = "DB", .Vmax = 100, .Bild = New Bitmap(40, 20)}
     End Function
 
     ''' <summary>
