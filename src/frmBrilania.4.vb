@@ -36,7 +36,7 @@ Partial Public Class frmBrilania
         bnTPN_übernahme.Visible = Daten_ins_TPN
         gbSchnellstart.Visible = My.Settings.Schnellstart
         Koordinaten = New Klasse_Mauskoordinaten
-        tbBildgröße.Value = Math.Min(tbBildgröße.Maximum, Math.Max(tbBildgröße.Minimum, My.Settings.Zoom))
+        tbBildgröße.Value = My.Settings.Zoom
         Größenfaktor = tbBildgröße.Value / 10
         lblBildgröße.Text = Größenfaktor
         lblZugname.Text = ""
@@ -155,12 +155,17 @@ Partial Public Class frmBrilania
         Der_Zug.Clear()
         tfz_bereits_gewählt = False
         Tfz = False
+        Ladungsanzeige_zurücksetzen()
+        Zug_geändert()
+        lblZugname.Text = ""
+    End Sub
+
+    'Ein neuer oder geladener Zug beginnt ohne von Hand beladene Wagen und ohne angezeigte Güter.
+    Private Sub Ladungsanzeige_zurücksetzen()
         ReDim von_Hand_beladen(49)
         For Each Liste In Liste_Checkedlistboxen_der_Beladungsoptionen
             Liste.Items.Clear()
         Next
-        Zug_geändert()
-        lblZugname.Text = ""
     End Sub
 
     'Jede Änderung am Zug setzt Zug_gespeichert zurück.
@@ -221,9 +226,7 @@ Partial Public Class frmBrilania
             Liste_Label_Bremse_leer(i).Visible = fz.Art = "Wagen"
             Liste_Label_Bremse_voll(i).ForeColor = If(fz.Bremsstellungleer And fz.Art = "Wagen", Color.Gray, Color.Red)
             Liste_Label_Bremse_leer(i).ForeColor = If(fz.Bremsstellungleer, Color.Red, Color.Gray)
-            With Liste_Groupboxen_der_Beladungsoptionen(i)
-                .SetBounds(x, y + Bildhöhe + 50, 122, 102)
-            End With
+            Liste_Groupboxen_der_Beladungsoptionen(i).SetBounds(x, y + Bildhöhe + 50, 122, 102)
             If Liste_Textboxen_Beladungsgewicht(i).Text <> fz.Beladungsgewicht.ToString Then
                 Liste_Textboxen_Beladungsgewicht(i).Text = fz.Beladungsgewicht.ToString
             End If
