@@ -50,11 +50,7 @@ Partial Public Class frmBrilania
         End If
 
         For i = 0 To Liste_Schnellstartbutton.Count - 1
-            If My.Settings.SchnellstartNamen IsNot Nothing AndAlso i < My.Settings.SchnellstartNamen.Count Then
-                Schnellstartpfad(i) = My.Settings.SchnellstartNamen(i)
-            Else
-                Schnellstartpfad(i) = ""
-            End If
+            Schnellstartpfad(i) = My.Settings.SchnellstartNamen(i)
             Schnellstartbutton_beschriften(i)
         Next
 
