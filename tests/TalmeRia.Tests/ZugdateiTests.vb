@@ -5,6 +5,8 @@ Public Class ZugdateiTests
         Im_UI_Thread(
             Sub()
                 Dim Fenster = Hauptfenster()
+                'Wie beim ersten Start: kein gespeicherter Wert, SchnellstartNamen kommt aus der Vorgabe.
+                TalmeRia.My.Settings.PropertyValues("SchnellstartNamen").SerializedValue = Nothing
                 Datenbank_einrichten(Fenster)
                 Fenster.bnTfz_eingleisen.PerformClick()
                 Fenster.bnWagen_ankoppeln.PerformClick()
@@ -18,6 +20,7 @@ Public Class ZugdateiTests
                 Fenster.ToolStripMenuItem28.PerformClick() 'Zuordnen auf Button 2
                 Dim Zugname = IO.Path.GetFileNameWithoutExtension(frmBrilania.Dateipfad_Zugdatei)
                 Assert.Equal(Zugname, Fenster.bn2Schnellstart.Text)
+                TalmeRia.My.Settings.Reload()
                 Assert.Equal(frmBrilania.Dateipfad_Zugdatei, TalmeRia.My.Settings.SchnellstartNamen(1))
 
                 Fenster.NeuToolStripMenuItem.PerformClick()
