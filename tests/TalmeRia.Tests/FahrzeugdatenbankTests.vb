@@ -53,8 +53,8 @@ Public Class FahrzeugdatenbankTests
             Sub()
                 Dim Fenster = Hauptfenster()
                 Datenbank_einrichten(Fenster)
-                Dim Erfassung As New frmDatenerfassung
-                Erfassung.Show()
+                Fenster.NeuToolStripMenuItem1.PerformClick() 'Fahrzeug > neu
+                Dim Erfassung = Application.OpenForms.OfType(Of frmDatenerfassung).Single
                 Erfassung.txtName.Text = "Res"
                 Erfassung.cboGattung.SelectedItem = "Wagen"
                 Dim Meldung = Meldung_bei(Sub() Erfassung.btnDaten_einfügen.PerformClick())
@@ -71,6 +71,8 @@ Public Class FahrzeugdatenbankTests
                     Assert.Equal(22D, .Masse)
                     Assert.NotNull(.Bild)
                 End With
+                Erfassung.Close()
+                Assert.Equal({"Res", "Rungenwagen"}, Fenster.cboWagen.Items.Cast(Of Fahrzeug).Select(Function(f) f.Name))
             End Sub)
     End Sub
 
@@ -115,11 +117,13 @@ Public Class FahrzeugdatenbankTests
             Sub()
                 Dim Fenster = Hauptfenster()
                 Datenbank_einrichten(Fenster)
-                Dim Auswahl As New dlgFahrzeug_auswählen With {.Fahrzeug_löschen = True}
-                Auswahl.Show()
+                Fenster.LöschenToolStripMenuItem.PerformClick() 'Fahrzeug > löschen
+                Dim Auswahl = Application.OpenForms.OfType(Of dlgFahrzeug_auswählen).Single
                 Auswahl.lbFahrzeuge.SelectedIndex = 1
                 Meldung_bei(Sub() Auswahl.OK_Button.PerformClick(), "Yes")
                 Assert.Equal({"V100", "Stopfer"}, Fenster.Fahrzeugliste.Select(Function(f) f.Name))
+                Assert.Empty(Fenster.cboWagen.Items)
+                Assert.Contains("1 Tfz, 1 Baumaschienen und 0 Wagen", Fenster.ToolStripStatusLabel1.Text)
             End Sub)
     End Sub
 End Class
