@@ -89,6 +89,7 @@ Partial Public Class frmBrilania
 
             With Liste_Textboxen_Beladungsgewicht(i - 1)
                 If .ContextMenuStrip Is Nothing Then .ContextMenuStrip = cms_F1_Ladung
+                .ContextMenu = Nothing 'Monos eingebautes Textmenü ginge dem ContextMenuStrip vor.
                 AddHandler .TextChanged, AddressOf txtLadung_TextChanged
             End With
             AddHandler Liste_Label_Bremse_voll(i - 1).Click, AddressOf Bremse_Click

@@ -75,18 +75,31 @@ Public Class BeladungTests
     End Sub
 
     ''' <summary>
-    ''' Makes the load box the menu's source, as a right click on the box does.
+    ''' Sends the load box the message of a right button released over it, so that the box opens
+    ''' its context menu as a right click does.
     ''' </summary>
     Private Sub Kontextmenü_öffnen(ByVal Feld As TextBox)
-        Dim Quelle = GetType(ContextMenuStrip).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).First(Function(f) f.FieldType Is GetType(Control))
-        Quelle.SetValue(Feld.ContextMenuStrip, Feld)
+        Const WM_RBUTTONUP As Integer = &H205
+        Dim Uhr As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler Uhr.Tick, Sub()
+                                 IO.File.AppendAllText("/tmp/tick.txt", "TICK" & vbLf)
+                                 Uhr.Stop()
+                                 SendKeys.SendWait("{ESC}")
+                                 IO.File.AppendAllText("/tmp/tick.txt", "SENT" & vbLf)
+                             End Sub
+        Uhr.Start()
+        Dim Nachricht = Message.Create(Feld.Handle, WM_RBUTTONUP, IntPtr.Zero, New IntPtr(5 + (5 << 16)))
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {Nachricht})
     End Sub
 
     <Fact>
-    Public Sub Kontextmenü_setzt_Halbvoll_und_Leer()
+    Public Sub Kontextmenü_setzt_Voll_Halbvoll_und_Leer()
         Im_UI_Thread(
             Sub()
                 Dim Fenster = Zug_mit_zwei_Wagen()
+                For i = 1 To 8
+                    Fenster.bnWagen_ankoppeln.PerformClick()
+                Next
                 Kontextmenü_öffnen(Fenster.txtLadung_F3)
                 Fenster.cms_F3_Ladung.Items(1).PerformClick()
                 Assert.Equal(25D, Fenster.Der_Zug(2).Beladungsgewicht)
@@ -96,6 +109,13 @@ Public Class BeladungTests
                 Kontextmenü_öffnen(Fenster.txtLadung_F3)
                 Fenster.cms_F3_Ladung.Items(2).PerformClick()
                 Assert.Equal(0D, Fenster.Der_Zug(2).Beladungsgewicht)
+
+                'Ab Platz 11 teilen sich die Felder cms_F1_Ladung; dessen erster Eintrag nennt den Wagen.
+                Kontextmenü_öffnen(Fenster.txtLadung_F11)
+                Assert.Equal("Wagen 11: Res", Fenster.tsmWgnr.Text)
+                Fenster.VollToolStripMenuItem.PerformClick()
+                Assert.Equal(50D, Fenster.Der_Zug(10).Beladungsgewicht)
+                Assert.Equal("50", Fenster.txtLadung_F11.Text)
             End Sub)
     End Sub
 

@@ -29,8 +29,10 @@ Friend Module Oberfläche
                                      End Try
                                  End Sub)
         Ablauf.SetApartmentState(ApartmentState.STA)
+        Ablauf.IsBackground = True
         Ablauf.Start()
-        Ablauf.Join()
+        'A body caught in a modal loop (a menu or dialog nobody closes) fails instead of hanging the run.
+        If Not Ablauf.Join(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("The test's window thread did not return.")
         If Fehler IsNot Nothing Then Fehler.Throw()
     End Sub
 
