@@ -21,4 +21,30 @@ Public Class UpdateTests
         Assert.Equal("neu", IO.File.ReadAllText(IO.Path.Combine(Ordner, "Trassenguide.exe")))
         Assert.True(IO.File.Exists(IO.Path.Combine(Ordner, "Daten", "Liste.txt")))
     End Sub
+
+    ''' <summary>
+    ''' The running processes whose command line names Updater.exe and this process's id.
+    ''' </summary>
+    Private Function Updater_Prozesse() As List(Of Process)
+        Dim Aufruf = Function(p As Process) If(IO.File.Exists("/proc/" & p.Id & "/cmdline"), IO.File.ReadAllText("/proc/" & p.Id & "/cmdline"), "")
+        Return Process.GetProcesses().Where(Function(p) Aufruf(p).Contains("Updater.exe") AndAlso Aufruf(p).Contains(CStr(Process.GetCurrentProcess.Id))).ToList
+    End Function
+
+    <Fact>
+    Public Sub Beim_Beenden_startet_der_Updater_nur_nach_einem_Update()
+        Dim Anwendung As New TalmeRia.My.MyApplication
+        Dim Beenden = Sub() GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Anwendung, Nothing)
+        Beenden()
+        Assert.Empty(Updater_Prozesse())
+
+        Updaten.Updateprozedur = True
+        Try
+            Beenden()
+            Dim Updater = Updater_Prozesse()
+            Assert.Single(Updater)
+            Updater(0).Kill()
+        Finally
+            Updaten.Updateprozedur = False
+        End Try
+    End Sub
 End Class
