@@ -20,7 +20,7 @@ Module Updater
                 Threading.Thread.Sleep(200)
             Loop
         Catch ex As ArgumentException
-            'Trassenguide ist schon beendet.
+            'Trassenguide has already ended.
         End Try
         For Each Datei As String In Directory.GetFiles(Einstellungen("Updatepfad"))
             File.Copy(Datei, Path.Combine(Einstellungen("APPPfad"), Path.GetFileName(Datei)), True)
