@@ -37,14 +37,19 @@ Public Class UpdateTests
         Beenden()
         Assert.Empty(Updater_Prozesse())
 
+        'Settings.txt in the current directory, as UpdateAusführen writes it: the updater waits there for this process.
+        Dim Bisher = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(Temporäre_Datei("")).FullName
+        IO.File.WriteAllText("Settings.txt", "APPPfad = " & Environment.CurrentDirectory & vbLf & "Updatepfad = " & Environment.CurrentDirectory & vbLf)
         Updaten.Updateprozedur = True
         Try
             Beenden()
-            Dim Updater = Updater_Prozesse()
-            Assert.Single(Updater)
-            Updater(0).Kill()
+            'Until the new process has its own command line, /proc shows this process's.
+            Assert.True(Threading.SpinWait.SpinUntil(Function() Updater_Prozesse().Count = 1, 10000))
+            Updater_Prozesse().Single.Kill()
         Finally
             Updaten.Updateprozedur = False
+            Environment.CurrentDirectory = Bisher
         End Try
     End Sub
 End Class
