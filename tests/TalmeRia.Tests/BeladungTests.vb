@@ -82,10 +82,8 @@ Public Class BeladungTests
         Const WM_RBUTTONUP As Integer = &H205
         Dim Uhr As New Windows.Forms.Timer With {.Interval = 300}
         AddHandler Uhr.Tick, Sub()
-                                 IO.File.AppendAllText("/tmp/tick.txt", "TICK" & vbLf)
                                  Uhr.Stop()
                                  SendKeys.SendWait("{ESC}")
-                                 IO.File.AppendAllText("/tmp/tick.txt", "SENT" & vbLf)
                              End Sub
         Uhr.Start()
         Dim Nachricht = Message.Create(Feld.Handle, WM_RBUTTONUP, IntPtr.Zero, New IntPtr(5 + (5 << 16)))
