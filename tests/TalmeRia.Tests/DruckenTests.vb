@@ -37,7 +37,6 @@ Public Class DruckenTests
                 Fenster.bnWagen_ankoppeln.PerformClick()
                 Dim Vier = Unterste_Zeile_mit_Tinte(Fenster.Der_Zug)
                 Dim Leer = Unterste_Zeile_mit_Tinte(New List(Of Fahrzeug))
-                Console.WriteLine("TINTE {0} {1} {2}", Leer, Eins, Vier)
                 Assert.True(Leer > 0)
                 Assert.True(Eins > Leer)
                 Assert.True(Vier > Eins)
