@@ -65,12 +65,12 @@ Public Class Drucken
 
     Private Sub Druckevent(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles _Ausgabeformular.PrintPage
 
-        Dim Überschrift_Schriftart As New Font("Arial", 24, FontStyle.Bold)
-        Dim Normalschrift As New Font("Arial", 12, FontStyle.Regular)
-        Dim Parameterschrift As New Font("Arial", 12, FontStyle.Underline)
-        Dim Tabellenfont_klein As New Font("Arial", 9, FontStyle.Regular)
-        Dim Stift_Kraftschluss As New Pen(Color.Black, 5)
-        Dim Stift As New Pen(Color.Black, 2)
+        Using Überschrift_Schriftart As New Font("Arial", 24, FontStyle.Bold),
+            Normalschrift As New Font("Arial", 12, FontStyle.Regular),
+            Parameterschrift As New Font("Arial", 12, FontStyle.Underline),
+            Tabellenfont_klein As New Font("Arial", 9, FontStyle.Regular),
+            Stift_Kraftschluss As New Pen(Color.Black, 5),
+            Stift As New Pen(Color.Black, 2)
 
         Dim Zeilenhöhe As Integer = 30
         Dim Startzeile_Parameter As Integer = 130
@@ -270,11 +270,11 @@ Public Class Drucken
             Dim Prozess_Fahrzeugzähler As Integer = 0
             Dim AusgabeStringbeladungen(49, 4) As String
             ' Checked-list box i is taken as the loading of vehicle i. The array has room for 50
-            ' vehicles with 5 checked entries each, and anything beyond that raises an index
-            ' error. Only the first four entries of each vehicle are printed.
+            ' vehicles with 5 checked entries each; further checked entries are not taken. Only
+            ' the first four entries of each vehicle are printed.
             For i = 0 To frmBrilania.Liste_Checkedlistboxen_der_Beladungsoptionen.Count - 1
 
-                For ii = 0 To frmBrilania.Liste_Checkedlistboxen_der_Beladungsoptionen(i).CheckedItems.Count - 1
+                For ii = 0 To Math.Min(frmBrilania.Liste_Checkedlistboxen_der_Beladungsoptionen(i).CheckedItems.Count, 5) - 1
 
 
                     If frmBrilania.Liste_Checkedlistboxen_der_Beladungsoptionen(i).CheckedItems.Count = 0 Then
@@ -401,6 +401,7 @@ Public Class Drucken
 
             _Fahrzeugzähler = -1 'Fahrzeugzähler wieder auf -1 zurücksetzten
         End With
+        End Using
         End Using
 
     End Sub

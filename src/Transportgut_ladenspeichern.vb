@@ -44,9 +44,9 @@ Public Class Transportgut_ladenspeichern
         Dim Transportserializer As New XmlSerializer(GetType(List(Of Transportgut)))
 
         ' An existing file at this path is overwritten.
-        Dim TransportListeFile As New StreamWriter(Speicherpfad)
-        Transportserializer.Serialize(TransportListeFile, Transportliste)
-        TransportListeFile.Close()
+        Using TransportListeFile As New StreamWriter(Speicherpfad)
+            Transportserializer.Serialize(TransportListeFile, Transportliste)
+        End Using
 
         Return Nothing
     End Function

@@ -21,7 +21,7 @@ Public Module Updaten
                         Dim Endposition As Integer
                         Dim Startposition As Integer = InStr(zeile, "=")
                         Endposition = InStr(zeile, " onclick")
-                        ZipURL = zeile.Substring(Startposition + 1, Endposition - Startposition - 3)
+                        If Endposition > 0 Then ZipURL = zeile.Substring(Startposition + 1, Endposition - Startposition - 3)
                     End If
                 End While
             End Using
@@ -32,6 +32,7 @@ Public Module Updaten
                 IO.File.Delete(Datei)
             Next
         End If
+        If ZipURL = "" Then Exit Sub
         Dim zip_uri As New Uri(ZipURL)
         IO.Directory.CreateDirectory(Updatepfad)
         Try
@@ -42,6 +43,7 @@ Public Module Updaten
             Else
                 MsgBox(ex.ToString)
             End If
+            Exit Sub
         End Try
 
         Dim zippen As New ZipUnzip.Zipping
@@ -51,7 +53,7 @@ Public Module Updaten
         Dim Major As Integer = 1
         Dim Minor As Integer = 8
         Dim Build As Integer = 6
-        Dim exepunkt As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "Trassenguide.exe")
+        Dim exepunkt As String = IO.Path.Combine(Updatepfad, "Trassenguide.exe")
         If Not IO.File.Exists(exepunkt) Then Exit Sub
         Dim versions As FileVersionInfo = FileVersionInfo.GetVersionInfo(IO.Path.Combine(Updatepfad, "Trassenguide.exe"))
         Dim result As Boolean

@@ -133,6 +133,7 @@ Public Class frmBeladungsassistent
     Private Sub bn_Schienen_hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bn_Schienen_hinzufügen.Click
         ' This adds the same selected item once per counted piece, so 3 pieces give three entries.
         ' A count of 0 adds nothing, but a log line is still written.
+        If cbSchienen.SelectedItem Is Nothing Then Exit Sub
         For i As Integer = 1 To nudSchienen.Value
             frmBrilania.Beladung.Add(cbSchienen.SelectedItem)
         Next
@@ -146,6 +147,7 @@ Public Class frmBeladungsassistent
         If e.KeyChar = Chr(13) Then
             ' This marks the Enter key as handled so the control does not process it further.
             e.Handled = True
+            If cbSchienen.SelectedItem Is Nothing Then Exit Sub
             For i As Integer = 1 To nudSchienen.Value
                 frmBrilania.Beladung.Add(cbSchienen.SelectedItem)
             Next
@@ -156,6 +158,7 @@ Public Class frmBeladungsassistent
     End Sub
 
     Private Sub bnGroßteile_hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnGroßteile_hinzufügen.Click
+        If cbGroßteile.SelectedItem Is Nothing Then Exit Sub
         For i As Integer = 1 To nudGroßteile.Value
             frmBrilania.Beladung.Add(cbGroßteile.SelectedItem)
         Next
@@ -165,6 +168,7 @@ Public Class frmBeladungsassistent
     End Sub
     Private Sub nudGroßteile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nudGroßteile.KeyPress
         If e.KeyChar = Chr(13) Then
+            If cbGroßteile.SelectedItem Is Nothing Then Exit Sub
             For i As Integer = 1 To nudGroßteile.Value
                 frmBrilania.Beladung.Add(cbGroßteile.SelectedItem)
             Next
@@ -175,6 +179,7 @@ Public Class frmBeladungsassistent
     End Sub
 
     Private Sub bn_Schwellen_hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bn_Schwellen_hinzufügen.Click
+        If cbSchwellen.SelectedItem Is Nothing Then Exit Sub
         For i As Integer = 1 To nudSchwellen.Value
             frmBrilania.Beladung.Add(cbSchwellen.SelectedItem)
         Next
@@ -184,6 +189,7 @@ Public Class frmBeladungsassistent
     End Sub
     Private Sub nudSchwellen_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nudSchwellen.KeyPress
         If e.KeyChar = Chr(13) Then
+            If cbSchwellen.SelectedItem Is Nothing Then Exit Sub
             For i As Integer = 1 To nudSchwellen.Value
                 frmBrilania.Beladung.Add(cbSchwellen.SelectedItem)
             Next
@@ -194,6 +200,7 @@ Public Class frmBeladungsassistent
     End Sub
 
     Private Sub bnMaschienen_hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnMaschienen_hinzufügen.Click
+        If cboMaschienen.SelectedItem Is Nothing Then Exit Sub
         For i As Integer = 1 To nudMaschienen.Value
             frmBrilania.Beladung.Add(cboMaschienen.SelectedItem)
         Next
@@ -203,6 +210,7 @@ Public Class frmBeladungsassistent
     End Sub
     Private Sub nudMaschienen_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nudMaschienen.KeyPress
         If e.KeyChar = Chr(13) Then
+            If cboMaschienen.SelectedItem Is Nothing Then Exit Sub
             For i As Integer = 1 To nudMaschienen.Value
                 frmBrilania.Beladung.Add(cboMaschienen.SelectedItem)
             Next
@@ -216,6 +224,7 @@ Public Class frmBeladungsassistent
         ' Bulk goods are entered in tonnes with one decimal place, and each tenth of a tonne adds
         ' one list entry, so 2.5 t adds 25 entries. The weight total then counts the item's
         ' Gewicht once per entry.
+        If cbSchüttgut.SelectedItem Is Nothing Then Exit Sub
         For i As Integer = 1 To nudSchüttgut.Value * 10
             frmBrilania.Beladung.Add(cbSchüttgut.SelectedItem)
         Next
@@ -227,6 +236,7 @@ Public Class frmBeladungsassistent
     End Sub
     Private Sub nudSchüttgut_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nudSchüttgut.KeyPress
         If e.KeyChar = Chr(13) Then
+            If cbSchüttgut.SelectedItem Is Nothing Then Exit Sub
             For i As Integer = 1 To nudSchüttgut.Value * 10
                 frmBrilania.Beladung.Add(cbSchüttgut.SelectedItem)
             Next
@@ -237,6 +247,7 @@ Public Class frmBeladungsassistent
     End Sub
 
     Private Sub bnSchotter_hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnSchotter_hinzufügen.Click
+        If cbSchotter.SelectedItem Is Nothing Then Exit Sub
         For i As Integer = 1 To nudSchotter.Value * 10
             frmBrilania.Beladung.Add(cbSchotter.SelectedItem)
         Next
@@ -247,6 +258,7 @@ Public Class frmBeladungsassistent
     Private Sub nudSchotter_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nudSchotter.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
+            If cbSchotter.SelectedItem Is Nothing Then Exit Sub
             For i As Integer = 1 To nudSchotter.Value * 10
                 frmBrilania.Beladung.Add(cbSchotter.SelectedItem)
             Next

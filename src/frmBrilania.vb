@@ -367,7 +367,7 @@ Partial Public Class frmBrilania
     ''' window lies under the cursor, which need not be this form.
     ''' </summary>
     <DllImport("user32", EntryPoint:="mouse_event", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
-    Public Shared Sub mouse_event(ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
+    Public Shared Sub mouse_event(ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As IntPtr)
     End Sub
 
 

@@ -210,9 +210,10 @@ Public Class frmDatenerfassung
         OpenFileDlog.Filter = "JPG-Bilder (.jpg/.jpeg)|*.jpg|BMP-Bilder (.bmp)|*.bmp"
         Bilduebernahme = OpenFileDlog.ShowDialog() 'Öffnet den Datei-Dialog
         If Bilduebernahme = System.Windows.Forms.DialogResult.OK And Not OpenFileDlog.FileName = "" Then
-            ' The bitmap keeps the chosen file open for as long as it exists.
-            Dim Quelle As New Bitmap(OpenFileDlog.FileName)
-            Bild = Quelle
+            ' A copy is kept, so the chosen file is closed again at once.
+            Using Quelle As New Bitmap(OpenFileDlog.FileName)
+                Bild = New Bitmap(Quelle)
+            End Using
             pbVorschau.Image = Bild
             Bild_ausgewählt = True
         End If

@@ -18,7 +18,7 @@ Public Class frmFahrzeug_Stamdaten
     End Sub
 
     Private Sub bnEinlesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnEinlesen.Click
-        einlesePfadangeben()
+        If einlesePfadangeben() <> Windows.Forms.DialogResult.OK Then Exit Sub
         frmBrilania.Fahrzeugliste = Laden(True)
         MsgBox(String.Format("Es wurden {0} Fahrzeuge eingelesen", frmBrilania.Fahrzeugliste.Count))
     End Sub
@@ -29,7 +29,7 @@ Public Class frmFahrzeug_Stamdaten
         AnzeigeBrilania.Show()
     End Sub
 
-    Sub einlesePfadangeben()
+    Function einlesePfadangeben() As DialogResult
 
         Dim ergebnis As DialogResult
 
@@ -42,10 +42,11 @@ Public Class frmFahrzeug_Stamdaten
             ToolStripStatusLabel1.Text = einlesepfad.FileName
             frmBrilania.dateipfad_Datenbank = einlesepfad.FileName
         End If
-    End Sub
+        Return ergebnis
+    End Function
 
 
-    Sub SpeicherPfadangeben()
+    Function SpeicherPfadangeben() As DialogResult
         Dim ergebnis As DialogResult
 
 
@@ -59,7 +60,8 @@ Public Class frmFahrzeug_Stamdaten
             frmBrilania.dateipfad_Datenbank = einlesepfad.FileName
             ToolStripStatusLabel1.Text = einlesepfad.FileName
         End If
-    End Sub
+        Return ergebnis
+    End Function
 
     Private Sub bnFahrzeugErstellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnFahrzeugErstellen.Click
         Dim Einleseform As New frmDatenerfassung
@@ -67,7 +69,7 @@ Public Class frmFahrzeug_Stamdaten
     End Sub
 
     Private Sub bnDatenSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnDatenSpeichern.Click
-        SpeicherPfadangeben()
+        If SpeicherPfadangeben() <> Windows.Forms.DialogResult.OK Then Exit Sub
         ' Only SystemException is caught here; any other exception propagates.
         Try
             Speichern(frmBrilania.Fahrzeugliste, True)

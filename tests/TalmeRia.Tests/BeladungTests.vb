@@ -58,6 +58,22 @@ Public Class BeladungTests
     End Sub
 
     <Fact>
+    Public Sub Eine_Güterart_ohne_Güter_fügt_nichts_hinzu()
+        Im_UI_Thread(
+            Sub()
+                Dim Fenster = Hauptfenster()
+                Fenster.Transportgut_Liste = New List(Of Transportgut) From {Gut("B70", "Schwellen", 5)}
+                Dim Assistent = Formulare.frmBeladungsassistent
+                Assistent.Show()
+                Assistent.bn_Schienen_hinzufügen.PerformClick()
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Assistent.nudSchotter, {New KeyPressEventArgs(Chr(13))})
+                Assert.Empty(Fenster.Beladung)
+                Assistent.bn_Schwellen_hinzufügen.PerformClick()
+                Assert.Equal("5 to ", Assistent.lblGesamtgewicht.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Getippte_Ladung_wird_geprüft()
         Im_UI_Thread(
             Sub()

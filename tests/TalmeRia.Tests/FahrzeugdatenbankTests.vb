@@ -126,4 +126,23 @@ Public Class FahrzeugdatenbankTests
                 Assert.Contains("1 Tfz, 1 Baumaschienen und 0 Wagen", Fenster.ToolStripStatusLabel1.Text)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Abgebrochene_Dateiauswahl_speichert_und_lädt_nichts()
+        Im_UI_Thread(
+            Sub()
+                Dim Fenster = Hauptfenster()
+                Datenbank_einrichten(Fenster)
+                frmBrilania.dateipfad_Datenbank = Temporäre_Datei(".xml")
+                IO.File.WriteAllText(frmBrilania.dateipfad_Datenbank, "bisher")
+                Dim Stammdaten As New frmFahrzeug_Stamdaten
+                Stammdaten.Show()
+                'Meldung_bei closes the file dialog as Abbrechen does.
+                Meldung_bei(Sub() Stammdaten.bnDatenSpeichern.PerformClick())
+                Meldung_bei(Sub() Fenster.SpeichernToolStripMenuItem1.PerformClick()) 'Datei > Fahrzeuge > Speichern
+                Assert.Equal("bisher", IO.File.ReadAllText(frmBrilania.dateipfad_Datenbank))
+                Meldung_bei(Sub() Stammdaten.bnEinlesen.PerformClick())
+                Assert.Equal(3, Fenster.Fahrzeugliste.Count)
+            End Sub)
+    End Sub
 End Class

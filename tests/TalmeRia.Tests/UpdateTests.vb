@@ -52,4 +52,48 @@ Public Class UpdateTests
             Environment.CurrentDirectory = Bisher
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Answers, through the default proxy, every request for the update host with Seite and a
+    ''' request for a zip with Zip, or with 404 when Zip is Nothing.
+    ''' </summary>
+    Private Function Updateserver(ByVal Seite As String, ByVal Zip As Byte()) As Net.HttpListener
+        Dim Frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Frei.Start()
+        Dim Port = CType(Frei.LocalEndpoint, Net.IPEndPoint).Port
+        Frei.Stop()
+        Dim Server As New Net.HttpListener
+        Server.Prefixes.Add("http://*:" & Port & "/")
+        Server.Start()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", Port)
+        Threading.Tasks.Task.Run(Sub()
+                                     Do While Server.IsListening
+                                         Dim Anfrage = Server.GetContext()
+                                         Dim Inhalt = If(Anfrage.Request.Url.AbsolutePath.EndsWith(".zip"), Zip, Text.Encoding.UTF8.GetBytes(Seite))
+                                         If Inhalt Is Nothing Then Anfrage.Response.StatusCode = 404 Else Anfrage.Response.OutputStream.Write(Inhalt, 0, Inhalt.Length)
+                                         Anfrage.Response.Close()
+                                     Loop
+                                 End Sub)
+        Return Server
+    End Function
+
+    <Fact>
+    Public Sub Updatesuche_ohne_Link_Download_oder_Programm_bricht_ab()
+        Dim Link = "<a href=""http://updates.example/downloads/Trassenguide+V1.9.0.zip"" onclick=""return true;"">neu</a>"
+        Dim Ohne_Programm As New IO.MemoryStream
+        Using Zip As New ZipArchive(Ohne_Programm, ZipArchiveMode.Create, True)
+            Zip.CreateEntry("Liesmich.txt").Open().Close()
+        End Using
+        'Only the failed download (404) shows its error; none of the three goes on to the version check.
+        Dim Fälle = {Tuple.Create("<html></html>", CType(Nothing, Byte()), False),
+                     Tuple.Create(Link, CType(Nothing, Byte()), True),
+                     Tuple.Create(Link, Ohne_Programm.ToArray, False)}
+        For Each Fall In Fälle
+            Using Server = Updateserver(Fall.Item1, Fall.Item2)
+                Dim Meldung = ""
+                Im_UI_Thread(Sub() Meldung = Meldung_bei(AddressOf Updaten.ausführen))
+                Assert.Equal(Fall.Item3, Meldung <> "")
+            End Using
+        Next
+    End Sub
 End Class
