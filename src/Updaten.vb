@@ -10,7 +10,13 @@ Public Module Updaten
     Public Sub ausführen()
 
         Dim request As Net.HttpWebRequest = Net.HttpWebRequest.Create("http://updates.example/projekte/software-entwicklung/updates/")
-        Dim response As Net.HttpWebResponse = request.GetResponse()
+        Dim response As Net.HttpWebResponse
+        Try
+            response = request.GetResponse()
+        Catch ex As Net.WebException
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim ZipURL As String = ""
 
         Using stream As IO.Stream = response.GetResponseStream()

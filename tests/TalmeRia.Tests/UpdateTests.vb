@@ -84,12 +84,14 @@ Public Class UpdateTests
         Using Zip As New ZipArchive(Ohne_Programm, ZipArchiveMode.Create, True)
             Zip.CreateEntry("Liesmich.txt").Open().Close()
         End Using
-        'Only the failed download (404) shows its error; none of the three goes on to the version check.
-        Dim Fälle = {Tuple.Create("<html></html>", CType(Nothing, Byte()), False),
+        'Only an unreachable host (no page) and a failed download (404) show their error; none goes on to the version check.
+        Dim Fälle = {Tuple.Create(CType(Nothing, String), CType(Nothing, Byte()), True),
+                     Tuple.Create("<html></html>", CType(Nothing, Byte()), False),
                      Tuple.Create(Link, CType(Nothing, Byte()), True),
                      Tuple.Create(Link, Ohne_Programm.ToArray, False)}
         For Each Fall In Fälle
             Using Server = Updateserver(Fall.Item1, Fall.Item2)
+                If Fall.Item1 Is Nothing Then Server.Stop()
                 Dim Meldung = ""
                 Im_UI_Thread(Sub() Meldung = Meldung_bei(AddressOf Updaten.ausführen))
                 Assert.Equal(Fall.Item3, Meldung <> "")
