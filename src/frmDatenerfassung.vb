@@ -32,7 +32,7 @@ Public Class frmDatenerfassung
         End If
     End Sub
 
-    Private Sub btn_DAten_einfügen(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDaten_einfügen.Click
+    Private Sub btnDaten_einfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDaten_einfügen.Click
 
         'Prüft ob name noch vorhanden ist
         For Each fz As Fahrzeug In frmBrilania.Fahrzeugliste
@@ -198,11 +198,11 @@ Public Class frmDatenerfassung
         End If
     End Sub
 
-    Private Sub CheckedListBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbLadung.Enter
+    Private Sub clbLadung_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbLadung.Enter
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPic_suche.Click
+    Private Sub btnPic_suche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPic_suche.Click
         '' Der Tastendruck erzeugt ein neuen Dialog und lässt den Anwender nach Bildern suchen
         Dim OpenFileDlog As New OpenFileDialog()
         Dim Bilduebernahme As DialogResult
@@ -300,7 +300,7 @@ Public Class frmDatenerfassung
         Next
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnAbbrechen.Click
+    Private Sub bnAbbrechen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnAbbrechen.Click
         Close()
     End Sub
 End Class

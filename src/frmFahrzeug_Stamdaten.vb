@@ -3,7 +3,7 @@ Public Class frmFahrzeug_Stamdaten
     'Zur Steuerung welche Daten gerade bearbeitet werden und zum Löschen wenn gewünscht
     Public löschen As Boolean = False
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnSchließen.Click
+    Private Sub bnSchließen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnSchließen.Click
 
 
         With frmBrilania
@@ -80,7 +80,7 @@ Public Class frmFahrzeug_Stamdaten
         End Try
     End Sub
 
-    Private Sub frmFahrzeugdatenbank_Leave(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmFahrzeug_Stamdaten_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' With an empty vehicle list the combo boxes are not refilled, so the status text written
         ' by the close button stays as it is.
         If frmBrilania.Fahrzeugliste.Count = 0 Then
