@@ -56,12 +56,9 @@ Public Module Updaten
         zippen.entpacken(IO.Path.Combine(Updatepfad, "AppUpdate.zip"), Updatepfad)
         If IO.File.Exists(IO.Path.Combine(Updatepfad, "AppUpdate.zip")) Then IO.File.Delete(IO.Path.Combine(Updatepfad, "AppUpdate.zip"))
 
-        Dim Major As Integer = 1
-        Dim Minor As Integer = 8
-        Dim Build As Integer = 6
         Dim exepunkt As String = IO.Path.Combine(Updatepfad, "Trassenguide.exe")
         If Not IO.File.Exists(exepunkt) Then Exit Sub
-        Dim versions As FileVersionInfo = FileVersionInfo.GetVersionInfo(IO.Path.Combine(Updatepfad, "Trassenguide.exe"))
+        Dim versions As FileVersionInfo = FileVersionInfo.GetVersionInfo(exepunkt)
         Dim result As Boolean
         result = New Version(versions.FileMajorPart, versions.FileMinorPart, versions.FileBuildPart) > New Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
 

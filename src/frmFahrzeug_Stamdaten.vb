@@ -99,7 +99,6 @@ Public Class frmFahrzeug_Stamdaten
         ' Art is matched exactly, so a vehicle whose Art is not "Tfz", "Baumaschiene" or "Wagen"
         ' appears in none of the three lists.
         Tfzliste = (From Fahrzeug In frmBrilania.Fahrzeugliste Where Fahrzeug.Art = "Tfz" Select Fahrzeug).ToList
-        BMliste = (From Fahrzeug In frmBrilania.Fahrzeugliste Where Fahrzeug.Art = "Tfz" Select Fahrzeug).ToList
         BMliste = (From B In frmBrilania.Fahrzeugliste Where B.Art = "Baumaschiene" Select B).ToList
         ' Each combo box is bound to a new snapshot list, so later changes to Fahrzeugliste only
         ' show after this runs again.
