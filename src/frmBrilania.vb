@@ -6,10 +6,6 @@ Imports System.Windows.Forms
 Partial Public Class frmBrilania
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This is the designer's container for non-visual components such as the timer, tool tips,
-    ''' error provider and context menus, so they are released together with the form.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents pbF18 As System.Windows.Forms.PictureBox
@@ -188,40 +184,16 @@ Partial Public Class frmBrilania
     ' Variablen möglichst immer unbenannt (dim), damit, sie nur innerhalb ihrer Sub's verfügbar sind.
     ' Nur Übergreifende Variablen ausserhalb hier dimmen.
     Public Shared dateipfad_Datenbank As String
-    ''' <summary>
-    ''' Shared fields belong to the class, not to one window. Every frmBrilania instance sees the same
-    ''' paths, and they keep their values after a form is closed for as long as the program runs.
-    ''' </summary>
     Public Shared Dateipfad_Zugdatei As String
-    ''' <summary>
-    ''' Nothing until dimensioned; reading an element before that throws NullReferenceException.
-    ''' </summary>
     Public Schnellstartpfad() As String
-    ''' <summary>
-    ''' Three states, so test HasValue to tell "not yet set" from False. In an If a Nothing value
-    ''' behaves like False, so "If Tfz Then" cannot tell the uninitialised state from "no
-    ''' locomotive".
-    ''' </summary>
     Public Tfz As Nullable(Of Boolean) 'uninitialisert = Nothing, True = Tfz ist aktuell eingleisent, False = Kein Tfz eingleisst ist aktuell
     Public warten_fertig As Boolean
     Public Daten_ins_TPN As Boolean
-    ''' <summary>
-    ''' At class level Dim declares a Private field of the form, not a local. Its value persists
-    ''' between calls and every method of this class can see and change it.
-    ''' </summary>
     Dim Anzuzeigendes_Fahrzeug As Integer
-    ''' <summary>
-    ''' Holds whole numbers only. A Decimal length such as GesamtLänge stored here is rounded with
-    ''' halves going to the even number, so 230.5 becomes 230.
-    ''' </summary>
     Dim Zuglänge As Integer
     'Liste für Transportgut anlegen. Bei Änderungen in Listenfenstern werden damit alle Informationen übergeben.
     Public Transportgut_Liste As List(Of Transportgut)
 
-    ''' <summary>
-    ''' Decimal keeps sums of lengths and weights exact in base ten: adding 0.1 t ten times gives
-    ''' exactly 1.0 t, which Single or Double would not.
-    ''' </summary>
     Private GesamtGewicht As Decimal 'Gesamtgewicht des Zuges (Leer+Beladung)
     Private GesamtLeergewicht As Decimal
     Private GesamtBremsgewicht As Decimal
@@ -229,29 +201,10 @@ Partial Public Class frmBrilania
     Private GesamtLänge As Decimal 'Gesammtlänge des Zuges
     Private GesamtLänge_ohne_Tfz As Decimal
     Private GesamtAchsen As Integer 'Gesamtanzahl der Achsen im Zug
-    ''' <summary>
-    ''' With no As clause this field is Object, which also means Option Strict is off here.
-    ''' Arithmetic on it is resolved at run time. Until something is assigned it holds Nothing,
-    ''' which numeric operators treat as zero.
-    ''' </summary>
     Private GesamtAchsen_ohne_Tfz
-    ''' <summary>
-    ''' Integer keeps whole brake percentages only. Brake percentage is braking weight over train
-    ''' weight times 100, e.g. 540 t on 600 t gives 90. A Decimal such as 89.5 stored here is
-    ''' rounded to the even neighbour (90), and 88.5 becomes 88.
-    ''' </summary>
     Private GesamtBrilaNia As Integer 'Summe der Bremshundertstel
     Private tfz_bereits_gewählt As Boolean
-    ''' <summary>
-    ''' As a form field this counter keeps its value after a loop ends. Each loop that uses it has
-    ''' to reset it first, or the next loop starts from the old count.
-    ''' </summary>
     Private Zähler As Integer 'Dient Schleifenabbruch
-    ''' <summary>
-    ''' Arrays declared without a size stay Nothing until ReDim, and indexing them earlier throws
-    ''' NullReferenceException. Indexes start at 0, and ReDim without Preserve clears values already
-    ''' stored.
-    ''' </summary>
     Private Gewicht() As Decimal 'Gewicht des Anzuhängenden Fahrzeuges
     Private Länge() As Decimal 'Länge des Fahrzeuges
     Private Bremsgewicht() As Decimal 'Bremsegewicht des Fahrzeuges
@@ -262,35 +215,16 @@ Partial Public Class frmBrilania
     Private Fahrzeug As String
     Private wagenladung As Decimal
     Private Gesamtkraft As Decimal
-    ''' <summary>
-    ''' This is Decimal while GesamtBrilaNia is Integer, so moving a value from here to there drops the
-    ''' fraction by rounding.
-    ''' </summary>
     Private Bremshundertstel As Decimal
     Private V_max As Integer
     Private Streckenklasse As String
 
-    ''' <summary>
-    ''' Whole numbers only. It is Public, so it can be set from outside this form.
-    ''' </summary>
     Public Streckenneigung As Integer 'Neigungsbedingte Geschwindigkeitsreduzierung
     Private Größenfaktor As Decimal
-    ''' <summary>
-    ''' Single holds about seven significant digits. A Decimal converted to it can lose digits, and
-    ''' comparing it with a Decimal total may not match exactly.
-    ''' </summary>
     Private Gewicht_pro_Achse As Single
     Private Gewicht_pro_Meter As Single
-    ''' <summary>
-    ''' A Boolean field starts False, so a freshly opened form counts as not saved until a save sets
-    ''' it.
-    ''' </summary>
     Private Zug_gespeichert As Boolean 'Zug_gespeichert wird zurückgesetzt wenn eine Änderung stattfindet.
     Private Strip As Integer
-    ''' <summary>
-    ''' Nothing until a List is created. Being a reference type, any window that receives this list
-    ''' works on the train itself, not on a copy.
-    ''' </summary>
     Public Der_Zug As List(Of Fahrzeug) 'Liste für alle Fahrzeuge die an den Zug drangehangen werden
     ''' <summary>
     ''' These lists gather controls named with a slot number, _F1 to _F50. The declarations above
@@ -374,27 +308,16 @@ Partial Public Class frmBrilania
 
     'Transportgut benötigt Variablen die auch in anderen Bereichen verwendet weerden müssen und deshalb hier vorab definiert werden:
     Private Schüttgutwagen_anzahl As Decimal 'EInheit: Stück
-    ''' <summary>
-    ''' These whole-number counts are kept in Decimal so they enter the Decimal weight sums
-    ''' directly. A fraction assigned to them is kept, not rounded.
-    ''' </summary>
     Private Schienenwagen_anzahl As Decimal 'EInheit: Stück
     Private Schwellenwagen_anzahl As Decimal 'EInheit: Stück
     Private Großteilewagen_anzahl As Decimal 'EInheit: Stück
     Private Maschienenwagen_anzahl As Decimal 'EInheit: Stück
     Private Schotterwagen_anzahl As Decimal 'EInheit: Stück
 
-    ''' <summary>
-    ''' Nothing until a List is created. Being Public, other windows can replace or fill it.
-    ''' </summary>
     Public Beladung As List(Of Transportgut)
     Public Beladungsanzeige As String
     Private hinzufügen As Boolean
 
-    ''' <summary>
-    ''' Weights in tonnes, all Decimal. They are Public, so other windows can read and overwrite
-    ''' them directly.
-    ''' </summary>
     Public Transportgutgewicht_in_to As Decimal
     Public Schwellengew_in_to As Decimal
     Public Großteilegew_in_to As Decimal
@@ -405,10 +328,6 @@ Partial Public Class frmBrilania
 
     'Gesamtgewicht_Transportgut_in_to = Wagen_mit_Maschienen_beladen * Ladung_Gewicht_pro_Wagen_Maschienen ...
     Private Gesamtgewicht_Transportgut_in_to As Decimal()
-    ''' <summary>
-    ''' Per-wagon load weight for one kind. With the formula above, 3 wagons loaded with machines at
-    ''' 40 t each give 120 t.
-    ''' </summary>
     Private Ladung_Gewicht_pro_Wagen_Maschienen As Decimal
     Private Ladung_Gewicht_pro_Wagen_Schienen As Decimal
     Private Ladung_Gewicht_pro_Wagen_Schwellen As Decimal
@@ -416,10 +335,6 @@ Partial Public Class frmBrilania
     Private Ladung_Gewicht_pro_Wagen_Schüttgut As Decimal
     Private Ladung_Gewicht_pro_Wagen_Schotter As Decimal
 
-    ''' <summary>
-    ''' Counts are kept as Decimal so they multiply with the Decimal per-wagon weights without
-    ''' conversion. Like the other unsized arrays, they stay Nothing until ReDim.
-    ''' </summary>
     Private Wagen_mit_Maschienen_beladen As Decimal()
     Private Wagen_mit_Schienen_beladen As Decimal()
     Private Wagen_mit_Schwellen_beladen As Decimal()
